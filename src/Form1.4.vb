@@ -89,6 +89,22 @@ Partial Public Class Form1
         Next
         int11 = 0
         Timer1.Start()
+        ' The chart: x by moment, the earliest at the left; y by price, the highest at the top.
+        Dim chart As New System.Drawing.Bitmap(PictureBox1.Width, PictureBox1.Height)
+        Dim span As Double = (moment.Max() - moment.Min()).TotalMinutes
+        Dim range As Double = price.Max() - price.Min()
+        Dim spot(4) As System.Drawing.PointF
+        For x As Integer = 0 To 4
+            spot(x).X = 20 + CSng(If(span > 0, (moment(x) - moment.Min()).TotalMinutes / span, 0.5) * (chart.Width - 40))
+            spot(x).Y = 20 + CSng(If(range > 0, (price.Max() - price(x)) / range, 0.5) * (chart.Height - 40))
+        Next
+        Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(chart)
+            g.DrawLines(System.Drawing.Pens.Blue, spot)
+            For x As Integer = 0 To 4
+                g.DrawString(Mid("ABCDE", x + 1, 1), Font, System.Drawing.Brushes.Black, spot(x).X + 3, spot(x).Y + 3)
+            Next
+        End Using
+        PictureBox1.Image = chart
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

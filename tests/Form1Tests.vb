@@ -117,4 +117,45 @@ Public Class Form1Tests
             Assert.Equal("  ", form.ToolStripStatusLabel2.Text)
         End Using
     End Sub
+
+    ' The pixels of the chart's lines, which are drawn in blue.
+    Private Shared Function BluePixels(ByVal image As Drawing.Image) As List(Of Drawing.Point)
+        Dim chart = CType(image, Drawing.Bitmap)
+        Dim found As New List(Of Drawing.Point)
+        For x = 0 To chart.Width - 1
+            For y = 0 To chart.Height - 1
+                Dim c = chart.GetPixel(x, y)
+                If c.A > 0 AndAlso c.B > c.R AndAlso c.B > c.G Then found.Add(New Drawing.Point(x, y))
+            Next
+        Next
+        Return found
+    End Function
+
+    <Fact>
+    Public Sub Button1DrawsTheEarliestPointLeftAndTheHighestOnTopAndRedrawsWhenAPriceChanges()
+        Using form = Shown()
+            form.Button1.PerformClick()
+            Dim lines = BluePixels(form.PictureBox1.Image)
+            ' A, the earliest, stands low; B, the highest, stands early.
+            Assert.InRange(lines.OrderBy(Function(p) p.X).First().Y, form.PictureBox1.Image.Height \ 2, form.PictureBox1.Image.Height)
+            Assert.InRange(lines.OrderBy(Function(p) p.Y).First().X, 0, form.PictureBox1.Image.Width \ 2)
+
+            form.TextBox3.Text = "1.07"
+            form.Button1.PerformClick()
+            Assert.NotEqual(lines, BluePixels(form.PictureBox1.Image))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChartDrawsPointsThatShareOnePriceOrOneMoment()
+        Using form = Shown()
+            SetPoints(form, OwnMoments, Enumerable.Repeat(1.5, 5).ToArray())
+            form.Button1.PerformClick()
+            Assert.Contains(BluePixels(form.PictureBox1.Image), Function(p) Math.Abs(p.Y - form.PictureBox1.Image.Height \ 2) <= 1)
+
+            SetPoints(form, Enumerable.Repeat(OwnMoments(0), 5).ToArray(), OwnPrices)
+            form.Button1.PerformClick()
+            Assert.Contains(BluePixels(form.PictureBox1.Image), Function(p) Math.Abs(p.X - form.PictureBox1.Image.Width \ 2) <= 1)
+        End Using
+    End Sub
 End Class
