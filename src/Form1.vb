@@ -232,7 +232,7 @@ Partial Public Class Form1
     Friend WithEvents LineShape5 As Microsoft.VisualBasic.PowerPacks.LineShape
     ''' <summary>
     ''' This is a plain field, not a control. It starts at 0 and keeps its value for the life of the
-    ''' form instance, across button clicks and tab changes.
+    ''' form instance, across tab changes; each click of Button1 sets it back to 0.
     ''' </summary>
     Private int11 As Integer
     ''' <summary>
