@@ -69,7 +69,7 @@ Partial Public Class Form1
                 TextBox601, TextBox599, TextBox597, TextBox595, TextBox593, TextBox591, TextBox589, TextBox587, TextBox585,
                 TextBox491, TextBox86, TextBox84, TextBox82, TextBox607, TextBox605, TextBox88, TextBox609, TextBox72}}
         Dim title() As String = {"Цена", "Время", "PTV"}
-        schet2 = ""
+        foundText = ""
         For t As Integer = 0 To 2
             i = 0
             For row As Integer = 0 To 9
@@ -78,8 +78,8 @@ Partial Public Class Form1
                         cells(t)(i).Text = Format(value(t, col) / value(t, row), "0.000")
                         For Each level As Double In New Double() {0.382, 0.5, 0.618, 1, 1.618, 2.618}
                             If col > row And Math.Abs(value(t, col) / value(t, row) - level) <= 0.01 Then
-                                If Len(schet2) > 0 Then schet2 = schet2 & " | "
-                                schet2 = schet2 & title(t) & " " & segment(col) & "/" & segment(row) & "=" & cells(t)(i).Text
+                                If Len(foundText) > 0 Then foundText = foundText & " | "
+                                foundText = foundText & title(t) & " " & segment(col) & "/" & segment(row) & "=" & cells(t)(i).Text
                             End If
                         Next
                         i = i + 1
@@ -87,7 +87,7 @@ Partial Public Class Form1
                 Next
             Next
         Next
-        int11 = 0
+        tickerStart = 0
         Timer1.Start()
         ' The chart: x by moment, the earliest at the left; y by price, the highest at the top.
         Dim chart As New System.Drawing.Bitmap(PictureBox1.Width, PictureBox1.Height)
@@ -108,12 +108,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        int11 = int11 + 1
+        tickerStart = tickerStart + 1
         ' Mid is 1-based: each tick starts one character later and shows at most 83, so the text
         ' scrolls left.
-        ToolStripStatusLabel2.Text = " Найдено: " & "|" & Mid(Convert.ToString(schet2), int11, 83)
-        ' Blanks the label once the start reaches the end of schet2.
-        If int11 >= Len(schet2) Then
+        ToolStripStatusLabel2.Text = " Найдено: " & "|" & Mid(Convert.ToString(foundText), tickerStart, 83)
+        ' Blanks the label once the start reaches the end of foundText.
+        If tickerStart >= Len(foundText) Then
             ToolStripStatusLabel2.Text = "  "
         End If
     End Sub

@@ -234,10 +234,10 @@ Partial Public Class Form1
     ''' This is a plain field, not a control. It starts at 0 and keeps its value for the life of the
     ''' form instance, across tab changes; each click of Button1 sets it back to 0.
     ''' </summary>
-    Private int11 As Integer
+    Private tickerStart As Integer
     ''' <summary>
     ''' This field starts as Nothing, not as an empty string. Visual Basic functions such as Len
     ''' treat Nothing as empty, but calling an instance method on it throws NullReferenceException.
     ''' </summary>
-    Private schet2 As String
+    Private foundText As String
 End Class
