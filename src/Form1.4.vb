@@ -111,7 +111,7 @@ Partial Public Class Form1
         tickerStart = tickerStart + 1
         ' Mid is 1-based: each tick starts one character later and shows at most 83, so the text
         ' scrolls left.
-        ToolStripStatusLabel2.Text = " Найдено: " & "|" & Mid(Convert.ToString(foundText), tickerStart, 83)
+        ToolStripStatusLabel2.Text = " Найдено: " & "|" & Mid(foundText, tickerStart, 83)
         ' Blanks the label once the start reaches the end of foundText.
         If tickerStart >= Len(foundText) Then
             ToolStripStatusLabel2.Text = "  "
